@@ -27,5 +27,8 @@ class Handler(BaseHTTPRequestHandler):
         self.end_headers()
         self.wfile.write(body)
 
+    def log_message(self, *args):
+        pass
+
 
 ThreadingHTTPServer(('127.0.0.1', 80), Handler).serve_forever()

@@ -1,6 +1,7 @@
 #!/bin/sh
 # Builds TelroRex and runs it, or its tests, among the stand-ins of stubs/: the hosts-file line,
 # the stand-in status server, and the site's scripts and the database editor laid beside the exe.
+# Without a display it starts Xvfb with the openbox window manager (minimizing needs one).
 #   sh stubs/run.sh test    builds and runs the tests
 #   sh stubs/run.sh start   builds and starts the program
 set -e
@@ -18,11 +19,17 @@ export TELROREX_STUBS="$root/stubs/state" MONO_IOMAP=all
 mkdir -p "$TELROREX_STUBS"
 printf Online > "$TELROREX_STUBS/state"
 python3 "$root/stubs/hotel_status.py" &
-server=$!
-trap 'kill $server' EXIT
-x=; [ -n "$DISPLAY" ] || x="xvfb-run -a"
+pids=$!
+trap 'kill $pids' EXIT
+if [ -z "$DISPLAY" ]; then
+  n=90; while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
+  export DISPLAY=:$n
+  Xvfb $DISPLAY -screen 0 1024x768x24 -nolisten tcp & pids="$pids $!"
+  sleep 1
+  openbox 2>/dev/null & pids="$pids $!"
+fi
 if [ "$1" = test ]; then
-  $x dotnet test "$root/tests" --no-build
+  dotnet test "$root/tests" --no-build
 else
-  $x mono "$out/TelroRex.exe"
+  mono "$out/TelroRex.exe"
 fi

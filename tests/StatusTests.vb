@@ -1,0 +1,65 @@
+Public Class StatusTests
+
+    ''' <summary>Clicks Refresh and waits for the check it brings; the check sets the interval back.</summary>
+    Private Shared Function CheckNow(ByVal form As TelroRex.frmMain) As Boolean
+        form.btnRefresh.PerformClick()
+        Assert.Equal(1000, form.Update1.Interval)
+        Return PumpUntil(Function() form.Update1.Interval <> 1000, 5)
+    End Function
+
+    <Fact>
+    Public Sub CheckShowsTheStateThatTheStatusServerReports()
+        ClearOptions()
+        Using form As TelroRex.frmMain = OpenMain()
+            Dim designerImage As Image = form.picStatus.Image
+            Assert.True(PumpUntil(Function() form.lblStatusChange.Text = "Online"))
+            Assert.Equal(60000, form.Update1.Interval)
+            Assert.Equal("Connected", form.lblRemoteStatus.Text)
+            Assert.Equal("http://hotel-status.example/statusimg.php", form.picServerStatus.ImageLocation)
+            Assert.NotSame(designerImage, form.picStatus.Image)
+            Assert.True(form.OnlineTray.Visible)
+            Assert.False(form.OfflineTray.Visible)
+
+            SetState("Offline")
+            form.numMinutes.Value = 3
+            Dim onlineImage As Image = form.picStatus.Image
+            Assert.True(CheckNow(form))
+            Assert.Equal(180000, form.Update1.Interval)
+            Assert.Equal("Offline", form.lblStatusChange.Text)
+            Assert.Equal("Offline", File.ReadAllText(Path.Combine(ExeDir, "status.txt")))
+            Assert.NotSame(onlineImage, form.picStatus.Image)
+            Assert.False(form.OnlineTray.Visible)
+            Assert.True(form.OfflineTray.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextOtherThanOnlineOrOfflineLeavesTheStateAsItWas()
+        ClearOptions()
+        Using form As TelroRex.frmMain = OnlineAfterFirstCheck()
+            SetState("Offline" & vbLf)
+            Assert.True(CheckNow(form))
+            Assert.Equal("Online", form.lblStatusChange.Text)
+            Assert.True(form.OnlineTray.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangeToOfflineRestartsOnceWithAutoRestart()
+        ClearOptions()
+        Using form As TelroRex.frmMain = OpenMain()
+            form.chkAutoRestart.Checked = True
+            Assert.True(PumpUntil(Function() form.lblStatusChange.Text = "Online"))
+            Dim start As Integer = LogCount()
+            SetState("Offline")
+            Assert.True(CheckNow(form))
+            Assert.Equal("Offline", form.lblStatusChange.Text)
+            Assert.True(PumpUntil(Function() LogSince(start).Contains("restart.bat: server Online")))
+
+            SetState("Offline")
+            Assert.True(CheckNow(form))
+            Threading.Thread.Sleep(500)
+            Assert.Equal(1, LogSince(start).Count(Function(line) line.StartsWith("restart.bat")))
+        End Using
+    End Sub
+End Class
