@@ -26,7 +26,7 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:$n
   Xvfb $DISPLAY -screen 0 1024x768x24 -nolisten tcp & pids="$pids $!"
   sleep 1
-  openbox 2>/dev/null & pids="$pids $!"
+  openbox >/dev/null 2>&1 & pids="$pids $!"
 fi
 if [ "$1" = test ]; then
   dotnet test "$root/tests" --no-build
