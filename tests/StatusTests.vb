@@ -7,6 +7,16 @@ Public Class StatusTests
         Return PumpUntil(Function() form.Update1.Interval <> 1000, 5)
     End Function
 
+    ''' <summary>Closes the open balloon tips and returns their titles.</summary>
+    Private Shared Function TakeBalloons() As String()
+        Dim balloons As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(box) box.GetType().Name = "BalloonWindow").ToArray()
+        Dim titles As String() = balloons.Select(Function(box) box.GetType().GetField("title", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box).ToString()).ToArray()
+        For Each box As Form In balloons
+            box.Close()
+        Next
+        Return titles
+    End Function
+
     <Fact>
     Public Sub CheckShowsTheStateThatTheStatusServerReports()
         ClearOptions()
@@ -41,6 +51,24 @@ Public Class StatusTests
             Assert.True(CheckNow(form))
             Assert.Equal("Online", form.lblStatusChange.Text)
             Assert.True(form.OnlineTray.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WarnShowsABalloonOnEachChange()
+        ClearOptions()
+        TakeBalloons()
+        Using form As TelroRex.frmMain = OnlineAfterFirstCheck()
+            Assert.Equal({"Online"}, TakeBalloons())
+            SetState("Offline")
+            Assert.True(CheckNow(form))
+            Assert.Equal({"Offline"}, TakeBalloons())
+            Assert.True(CheckNow(form))
+            Assert.Empty(TakeBalloons())
+            form.chkWarn.Checked = False
+            SetState("Online")
+            Assert.True(CheckNow(form))
+            Assert.Empty(TakeBalloons())
         End Using
     End Sub
 
