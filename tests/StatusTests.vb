@@ -75,9 +75,8 @@ Public Class StatusTests
     <Fact>
     Public Sub ChangeToOfflineRestartsOnceWithAutoRestart()
         ClearOptions()
-        Using form As TelroRex.frmMain = OpenMain()
+        Using form As TelroRex.frmMain = OnlineAfterFirstCheck()
             form.chkAutoRestart.Checked = True
-            Assert.True(PumpUntil(Function() form.lblStatusChange.Text = "Online"))
             Dim start As Integer = LogCount()
             SetState("Offline")
             Assert.True(CheckNow(form))
