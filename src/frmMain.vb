@@ -213,18 +213,23 @@ Public Class frmMain
             picMainStatus.ImageLocation = "http://hotel-status.example/statusimg_small.php"
             picServerStatus.ImageLocation = "http://hotel-status.example/statusimg.php"
             picWebStatus.ImageLocation = "http://hotel-status.example/statusimg_web.php"
-            Dim Status As String
+            Dim Status As String = ""
             Dim FileFound As Boolean = My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\status.txt")
-            If Not FileFound Then
-                My.Computer.Network.DownloadFile("http://hotel-status.example/statustext.php", My.Application.Info.DirectoryPath & "\status.txt")
-            End If
-            If FileFound Then
-                ' DownloadFile does not overwrite by default and throws if the file is already
-                ' there. The old file is deleted first so each check reads a fresh result.
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\status.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-                My.Computer.Network.DownloadFile("http://hotel-status.example/statustext.php", My.Application.Info.DirectoryPath & "\status.txt")
-            End If
-            Status = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\status.txt")
+            Try
+                If Not FileFound Then
+                    My.Computer.Network.DownloadFile("http://hotel-status.example/statustext.php", My.Application.Info.DirectoryPath & "\status.txt")
+                End If
+                If FileFound Then
+                    ' DownloadFile does not overwrite by default and throws if the file is already
+                    ' there. The old file is deleted first so each check reads a fresh result.
+                    My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\status.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                    My.Computer.Network.DownloadFile("http://hotel-status.example/statustext.php", My.Application.Info.DirectoryPath & "\status.txt")
+                End If
+                Status = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath & "\status.txt")
+            Catch ex As System.Net.WebException
+                ' The status server did not answer: the state shown stays as it was until a later
+                ' check gets an answer.
+            End Try
             ' Only the exact texts "Online" and "Offline" are recognised. Any other content,
             ' including extra whitespace or a newline, leaves the label and icons unchanged.
             Select Case Status
@@ -251,7 +256,11 @@ Public Class frmMain
         Dim HasAccess As Boolean = False
         ' This pings by host name and runs on every tick, whether or not the network check above
         ' passed.
-        HasAccess = My.Computer.Network.Ping(StatusStr)
+        Try
+            HasAccess = My.Computer.Network.Ping(StatusStr)
+        Catch ex As Exception
+            ' No network, or the name does not resolve: the server cannot be reached.
+        End Try
         If HasAccess Then
             lblRemoteStatus.Text = "Connected"
         Else

@@ -1,7 +1,8 @@
 # Stand-in for the hotel's status web server (http://hotel-status.example/), not the real site.
 # statustext.php answers the stand-in hotel server's state exactly as the file "state" in
-# $TELROREX_STUBS holds it (the site-script stand-ins and the tests write Online or Offline there);
-# the three status images answer a blank placeholder. Listens on 127.0.0.1 port 80 only.
+# $TELROREX_STUBS holds it (the site-script stand-ins and the tests write Online or Offline there),
+# and is down (503) while that file is missing; the three status images answer a blank placeholder.
+# Listens on 127.0.0.1 port 80 only.
 import os
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 
@@ -14,6 +15,9 @@ class Handler(BaseHTTPRequestHandler):
     def do_GET(self):
         page = self.path.split('?')[0]
         if page == '/statustext.php':
+            if not os.path.exists(STATE):
+                self.send_error(503)
+                return
             with open(STATE, 'rb') as f:
                 body, kind = f.read(), 'text/html'
         elif page in IMAGES:

@@ -44,6 +44,28 @@ Public Class StatusTests
     End Sub
 
     <Fact>
+    Public Sub CheckGoesOnWhenTheStatusServerOrTheServerCannotBeReached()
+        ClearOptions()
+        Using form As TelroRex.frmMain = OnlineAfterFirstCheck()
+            File.Delete(Path.Combine(StubDir, "state"))
+            Assert.True(CheckNow(form))
+            Assert.Equal("Online", form.lblStatusChange.Text)
+            SetState("Offline")
+            Assert.True(CheckNow(form))
+            Assert.Equal("Offline", form.lblStatusChange.Text)
+
+            Dim hosts As String = File.ReadAllText("/etc/hosts")
+            Try
+                File.WriteAllText("/etc/hosts", hosts.Replace(" HOTEL-SERVER", ""))
+                Assert.True(CheckNow(form))
+                Assert.Equal("Not Connected", form.lblRemoteStatus.Text)
+            Finally
+                File.WriteAllText("/etc/hosts", hosts)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TextOtherThanOnlineOrOfflineLeavesTheStateAsItWas()
         ClearOptions()
         Using form As TelroRex.frmMain = OnlineAfterFirstCheck()
