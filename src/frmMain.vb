@@ -50,9 +50,11 @@ Public Class frmMain
         Dim Exists As Boolean = False
 
         Try
-            If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex") Is Nothing Then
+            Dim SettingsKey As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex")
+            If SettingsKey Is Nothing Then
             Else
                 Exists = True
+                SettingsKey.Close()
             End If
         Finally
             My.Computer.Registry.CurrentUser.Close()
@@ -317,9 +319,11 @@ Public Class frmMain
         Dim Exists As Boolean = False
 
         Try
-            If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex") Is Nothing Then
+            Dim SettingsKey As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex")
+            If SettingsKey Is Nothing Then
             Else
                 Exists = True
+                SettingsKey.Close()
             End If
         Finally
             My.Computer.Registry.CurrentUser.Close()
@@ -328,6 +332,7 @@ Public Class frmMain
         If Exists = False Then
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sample Co.\TelroRex")
+            regKey.Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "AutoRestart", chkAutoRestart.Checked.ToString)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "Warn", chkWarn.Checked.ToString)
             ' The Decimal value is stored as text. Load converts it back and requires it to stay
@@ -433,30 +438,30 @@ Public Class frmMain
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        folDatabase.ShowDialog()
-        ' The database path is kept with a trailing "\", as the TextChanged handler requires.
-        txtDatabase.Text = folDatabase.SelectedPath & "\"
+        ' The database path is kept with a trailing "\", as the TextChanged handler requires. Cancel
+        ' keeps the path as it was.
+        If folDatabase.ShowDialog() = DialogResult.OK Then txtDatabase.Text = folDatabase.SelectedPath & "\"
     End Sub
 
     Private Sub btnBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse2.Click
-        folServer.ShowDialog()
         ' The server path is kept without a trailing "\"; txtServer_TextChanged warns when one is
         ' present.
-        txtServer.Text = folServer.SelectedPath
+        If folServer.ShowDialog() = DialogResult.OK Then txtServer.Text = folServer.SelectedPath
     End Sub
 
     Private Sub btnBrowse3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse3.Click
-        folDrive.ShowDialog()
-        txtDrive.Text = folDrive.SelectedPath
+        If folDrive.ShowDialog() = DialogResult.OK Then txtDrive.Text = folDrive.SelectedPath
     End Sub
 
     Private Sub btnSaveRemote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveRemote.Click
         Dim Exists As Boolean = False
 
         Try
-            If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex") Is Nothing Then
+            Dim SettingsKey As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Sample Co.\TelroRex")
+            If SettingsKey Is Nothing Then
             Else
                 Exists = True
+                SettingsKey.Close()
             End If
         Finally
             My.Computer.Registry.CurrentUser.Close()
@@ -465,6 +470,7 @@ Public Class frmMain
         If Exists = False Then
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Sample Co.\TelroRex")
+            regKey.Close()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "RemoteDatabase", txtDatabase.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "RemoteServer", txtServer.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "RemoteDrive", txtDrive.Text)
