@@ -92,10 +92,10 @@ Partial Class frmMain
         Me.picMainStatus = New System.Windows.Forms.PictureBox
         Me.OfflineTray = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.mnuTray = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.RestoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RestartServerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
-        Me.RestoreToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.RestoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Update1 = New System.Windows.Forms.Timer(Me.components)
         Me.lblStatusChange = New System.Windows.Forms.Label
@@ -822,15 +822,15 @@ Partial Class frmMain
         '
         'mnuTray
         '
-        Me.mnuTray.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestoreToolStripMenuItem, Me.RestartServerToolStripMenuItem, Me.ToolStripMenuItem1, Me.RestoreToolStripMenuItem1, Me.ExitToolStripMenuItem})
+        Me.mnuTray.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UpdateToolStripMenuItem, Me.RestartServerToolStripMenuItem, Me.ToolStripMenuItem1, Me.RestoreToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.mnuTray.Name = "mnuTray"
         Me.mnuTray.Size = New System.Drawing.Size(146, 98)
         '
-        'RestoreToolStripMenuItem
+        'UpdateToolStripMenuItem
         '
-        Me.RestoreToolStripMenuItem.Name = "RestoreToolStripMenuItem"
-        Me.RestoreToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
-        Me.RestoreToolStripMenuItem.Text = "&Update"
+        Me.UpdateToolStripMenuItem.Name = "UpdateToolStripMenuItem"
+        Me.UpdateToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
+        Me.UpdateToolStripMenuItem.Text = "&Update"
         '
         'RestartServerToolStripMenuItem
         '
@@ -843,11 +843,11 @@ Partial Class frmMain
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(142, 6)
         '
-        'RestoreToolStripMenuItem1
+        'RestoreToolStripMenuItem
         '
-        Me.RestoreToolStripMenuItem1.Name = "RestoreToolStripMenuItem1"
-        Me.RestoreToolStripMenuItem1.Size = New System.Drawing.Size(145, 22)
-        Me.RestoreToolStripMenuItem1.Text = "Re&store"
+        Me.RestoreToolStripMenuItem.Name = "RestoreToolStripMenuItem"
+        Me.RestoreToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
+        Me.RestoreToolStripMenuItem.Text = "Re&store"
         '
         'ExitToolStripMenuItem
         '
@@ -993,10 +993,10 @@ Partial Class frmMain
     Friend WithEvents chkBalloonClick As System.Windows.Forms.CheckBox
     Friend WithEvents chkCloseTray As System.Windows.Forms.CheckBox
     Friend WithEvents mnuTray As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents RestoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RestartServerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents RestoreToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents Label10 As System.Windows.Forms.Label

@@ -396,7 +396,7 @@ Public Class frmMain
     ''' This is the tray menu entry labelled Update. It forces an early check the same way Refresh
     ''' does.
     ''' </summary>
-    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         Update1.Stop()
         Update1.Interval = "1000"
         Update1.Start()
@@ -411,7 +411,7 @@ Public Class frmMain
     ''' This is the tray menu entry labelled Restore. Both icons are hidden while the window is
     ''' shown, but the next tick makes one visible again if the tray option is on.
     ''' </summary>
-    Private Sub RestoreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem1.Click
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
         OnlineTray.Visible = False
         OfflineTray.Visible = False
         Me.Show()

@@ -89,7 +89,7 @@ Public Class OptionsTrayTests
             form.btnClose.PerformClick()
             Assert.True(PumpUntil(Function() Not form.Visible))
             Assert.True(form.OnlineTray.Visible)
-            form.RestoreToolStripMenuItem1.PerformClick()
+            form.RestoreToolStripMenuItem.PerformClick()
             Assert.True(PumpUntil(Function() form.Visible))
             Assert.False(form.OnlineTray.Visible Or form.OfflineTray.Visible)
 
@@ -106,7 +106,7 @@ Public Class OptionsTrayTests
         Using form As TelroRex.frmMain = RestoredAfterFirstCheck()
             Dim start As Integer = LogCount()
             SetState("Offline")
-            form.RestoreToolStripMenuItem.PerformClick()
+            form.UpdateToolStripMenuItem.PerformClick()
             Assert.Equal(1000, form.Update1.Interval)
             Assert.True(PumpUntil(Function() form.lblStatusChange.Text = "Offline", 5))
             Assert.Equal(60000, form.Update1.Interval)
