@@ -25,7 +25,7 @@ Partial Class frmMain
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Me.btnClose = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnExit = New System.Windows.Forms.Button
         Me.tabMain = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.picStatus = New System.Windows.Forms.PictureBox
@@ -47,10 +47,10 @@ Partial Class frmMain
         Me.btnWebBackup = New System.Windows.Forms.Button
         Me.btnDatabaseBackup = New System.Windows.Forms.Button
         Me.btnServerBackup = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnRestart = New System.Windows.Forms.Button
         Me.btnShutdown = New System.Windows.Forms.Button
         Me.TabPage3 = New System.Windows.Forms.TabPage
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.btnOpenDatabase = New System.Windows.Forms.Button
         Me.btnTextpad = New System.Windows.Forms.Button
         Me.btnSettings = New System.Windows.Forms.Button
         Me.btnForums = New System.Windows.Forms.Button
@@ -130,15 +130,15 @@ Partial Class frmMain
         Me.btnClose.Text = "&Close"
         Me.btnClose.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnExit
         '
-        Me.Button1.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button1.Location = New System.Drawing.Point(13, 239)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "E&xit"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnExit.Location = New System.Drawing.Point(13, 239)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(75, 23)
+        Me.btnExit.TabIndex = 1
+        Me.btnExit.Text = "E&xit"
+        Me.btnExit.UseVisualStyleBackColor = True
         '
         'tabMain
         '
@@ -308,7 +308,7 @@ Partial Class frmMain
         Me.TabPage2.Controls.Add(Me.btnWebBackup)
         Me.TabPage2.Controls.Add(Me.btnDatabaseBackup)
         Me.TabPage2.Controls.Add(Me.btnServerBackup)
-        Me.TabPage2.Controls.Add(Me.Button2)
+        Me.TabPage2.Controls.Add(Me.btnRestart)
         Me.TabPage2.Controls.Add(Me.btnShutdown)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
@@ -354,14 +354,14 @@ Partial Class frmMain
         Me.btnServerBackup.Text = "Start Talterex &Server Backup"
         Me.btnServerBackup.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnRestart
         '
-        Me.Button2.Location = New System.Drawing.Point(4, 34)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(448, 23)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "&Restart Server"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnRestart.Location = New System.Drawing.Point(4, 34)
+        Me.btnRestart.Name = "btnRestart"
+        Me.btnRestart.Size = New System.Drawing.Size(448, 23)
+        Me.btnRestart.TabIndex = 1
+        Me.btnRestart.Text = "&Restart Server"
+        Me.btnRestart.UseVisualStyleBackColor = True
         '
         'btnShutdown
         '
@@ -374,7 +374,7 @@ Partial Class frmMain
         '
         'TabPage3
         '
-        Me.TabPage3.Controls.Add(Me.Button3)
+        Me.TabPage3.Controls.Add(Me.btnOpenDatabase)
         Me.TabPage3.Controls.Add(Me.btnTextpad)
         Me.TabPage3.Controls.Add(Me.btnSettings)
         Me.TabPage3.Controls.Add(Me.btnForums)
@@ -387,14 +387,14 @@ Partial Class frmMain
         Me.TabPage3.Text = "Control"
         Me.TabPage3.UseVisualStyleBackColor = True
         '
-        'Button3
+        'btnOpenDatabase
         '
-        Me.Button3.Location = New System.Drawing.Point(4, 154)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(454, 23)
-        Me.Button3.TabIndex = 5
-        Me.Button3.Text = "Open &Database"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.btnOpenDatabase.Location = New System.Drawing.Point(4, 154)
+        Me.btnOpenDatabase.Name = "btnOpenDatabase"
+        Me.btnOpenDatabase.Size = New System.Drawing.Size(454, 23)
+        Me.btnOpenDatabase.TabIndex = 5
+        Me.btnOpenDatabase.Text = "Open &Database"
+        Me.btnOpenDatabase.UseVisualStyleBackColor = True
         '
         'btnTextpad
         '
@@ -907,7 +907,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.picMainStatus)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.tabMain)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -938,7 +938,7 @@ Partial Class frmMain
 
     End Sub
     Friend WithEvents btnClose As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents tabMain As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
@@ -958,7 +958,7 @@ Partial Class frmMain
     Friend WithEvents lblDiskSpace As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents OfflineTray As System.Windows.Forms.NotifyIcon
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnRestart As System.Windows.Forms.Button
     Friend WithEvents btnShutdown As System.Windows.Forms.Button
     Friend WithEvents btnBackup As System.Windows.Forms.Button
     Friend WithEvents btnWebBackup As System.Windows.Forms.Button
@@ -969,7 +969,7 @@ Partial Class frmMain
     Friend WithEvents btnHome As System.Windows.Forms.Button
     Friend WithEvents btnSettings As System.Windows.Forms.Button
     Friend WithEvents btnTextpad As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenDatabase As System.Windows.Forms.Button
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents numMinutes As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label7 As System.Windows.Forms.Label

@@ -148,7 +148,7 @@ Public Class frmMain
     ''' End stops the process at once without raising FormClosing, so close-to-tray does not hold
     ''' back this exit.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         End
     End Sub
 
@@ -158,7 +158,7 @@ Public Class frmMain
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\bat\shutdown.bat")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnRestart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestart.Click
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\bat\restart.bat")
     End Sub
 
@@ -198,7 +198,7 @@ Public Class frmMain
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\bat\textpad.bat")
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnOpenDatabase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenDatabase.Click
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\bat\database.bat")
     End Sub
 
@@ -426,7 +426,7 @@ Public Class frmMain
     ''' Appending "\" sets Text again, which re-enters this handler. The text then ends with "\", so
     ''' it stops after one pass. Empty text becomes "\".
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged
+    Private Sub txtDatabase_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged
         If txtDatabase.Text.EndsWith("\") Then
         Else
             txtDatabase.Text = txtDatabase.Text & "\"

@@ -16,14 +16,14 @@ Public Class ScriptTests
 
     <Fact>
     Public Sub MaintenanceButtonsRunTheirScripts()
-        AssertRuns(Function(form) {form.btnShutdown, form.Button2, form.btnServerBackup, form.btnDatabaseBackup, form.btnWebBackup, form.btnBackup},
+        AssertRuns(Function(form) {form.btnShutdown, form.btnRestart, form.btnServerBackup, form.btnDatabaseBackup, form.btnWebBackup, form.btnBackup},
             {"shutdown.bat: server Offline", "restart.bat: server Online", "backup_server.bat: server backup asked for",
              "backup_database.bat: database backup asked for", "backup_web.bat: web site backup asked for", "backup.bat: all backups asked for"})
     End Sub
 
     <Fact>
     Public Sub ControlButtonsRunTheirScripts()
-        AssertRuns(Function(form) {form.btnSettings, form.btnTextpad, form.Button3},
+        AssertRuns(Function(form) {form.btnSettings, form.btnTextpad, form.btnOpenDatabase},
             {"config.bat: settings.ini editor asked for", "textpad.bat: text editor asked for", "database.bat: database tool asked for"})
     End Sub
 
