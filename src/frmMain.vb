@@ -36,12 +36,6 @@ Public Class frmMain
         Me.WindowState = FormWindowState.Normal
         Update1.Start()
 
-        Dim appTitle As String
-        If My.Application.Info.Title <> "" Then
-            appTitle = My.Application.Info.Title
-        Else
-            appTitle = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
-        End If
         LabelProductName.Text = My.Application.Info.ProductName
         LabelVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString)
         LabelCopyright.Text = My.Application.Info.Copyright
@@ -78,20 +72,20 @@ Public Class frmMain
         Dim RemoteDrive As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Sample Co.\TelroRex", "RemoteDrive", "Z:\")
         ' The stored strings "True" and "False" are converted implicitly to Boolean. They are
         ' written by Boolean.ToString, so they read back unchanged.
-        chkAutoRestart.Checked = AutoRestart.ToString
-        chkWarn.Checked = Warn.ToString
+        chkAutoRestart.Checked = AutoRestart
+        chkWarn.Checked = Warn
         ' CheckMin must convert to a number from 1 to 120, or assigning Value throws.
-        numMinutes.Value = CheckMin.ToString
+        numMinutes.Value = CheckMin
         ' Assigning False here raises chkTray_CheckedChanged, which clears and hides the four tray
         ' options. The lines after it then set those options from the registry.
-        chkTray.Checked = ShowTray.ToString
-        chkStartTray.Checked = StartTray.ToString
-        chkBalloonClick.Checked = BalloonClick.ToString
-        chkMinToTray.Checked = MinTray.ToString
-        chkCloseTray.Checked = CloseTray.ToString
-        txtDatabase.Text = RemoteDatabase.ToString
-        txtServer.Text = RemoteServer.ToString
-        txtDrive.Text = RemoteDrive.ToString
+        chkTray.Checked = ShowTray
+        chkStartTray.Checked = StartTray
+        chkBalloonClick.Checked = BalloonClick
+        chkMinToTray.Checked = MinTray
+        chkCloseTray.Checked = CloseTray
+        txtDatabase.Text = RemoteDatabase
+        txtServer.Text = RemoteServer
+        txtDrive.Text = RemoteDrive
         End If
 
 
@@ -207,11 +201,9 @@ Public Class frmMain
         ' from the option, e.g. 5 minutes gives 5 * 60000 = 300000 ms. The option allows 1 to 120,
         ' so the range is 60000 to 7200000 ms.
         Update1.Interval = numMinutes.Value * 60000
-        Dim StatusStr As String = "HOTEL-SERVER"
-        Dim NetAccess As Boolean = My.Computer.Network.IsAvailable
         ' Without a network, the status images and text are not refreshed, so no transition can be
         ' raised. The ping below still runs either way.
-        If NetAccess Then
+        If My.Computer.Network.IsAvailable Then
             picMainStatus.ImageLocation = "http://hotel-status.example/statusimg_small.php"
             picServerStatus.ImageLocation = "http://hotel-status.example/statusimg.php"
             picWebStatus.ImageLocation = "http://hotel-status.example/statusimg_web.php"
@@ -259,7 +251,7 @@ Public Class frmMain
         ' This pings by host name and runs on every tick, whether or not the network check above
         ' passed.
         Try
-            HasAccess = My.Computer.Network.Ping(StatusStr)
+            HasAccess = My.Computer.Network.Ping("HOTEL-SERVER")
         Catch ex As Exception
             ' No network, or the name does not resolve: the server cannot be reached.
         End Try
@@ -362,7 +354,7 @@ Public Class frmMain
         ' The interval is set to 1000 so a check happens within a second. That tick then sets the
         ' interval back to the configured minutes. Stop and Start restart the countdown.
         Update1.Stop()
-        Update1.Interval = "1000"
+        Update1.Interval = 1000
         Update1.Start()
     End Sub
 
@@ -398,7 +390,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         Update1.Stop()
-        Update1.Interval = "1000"
+        Update1.Interval = 1000
         Update1.Start()
     End Sub
 
